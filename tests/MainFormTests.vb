@@ -88,6 +88,10 @@ Public Class MainFormTests
         Return Enumerable.Range(1, 18).Count(Function(n) Find(form, row & n).Visible)
     End Function
 
+    Private Shared Function VisibleNames(form As Form) As List(Of String)
+        Return form.Controls.Cast(Of Control)().Where(Function(c) c.Visible).Select(Function(c) c.Name).ToList()
+    End Function
+
     ''' <summary>Answers one step and, when it is accepted, checks the box is locked and opens the next step.</summary>
     Private Shared Function Answer(form As Form, box As String, value As String, check As String, nextButton As String) As String
         Find(form, box).Text = value
@@ -249,7 +253,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub ResetStartsOverAndAClassBRoundFollows()
         Using form = Open()
-            Dim atStart = form.Controls.Cast(Of Control)().Where(Function(c) c.Visible).Select(Function(c) c.Name).ToList()
+            Dim atStart = VisibleNames(form)
             TypeHosts(form, "20")
             Click(form, "ClassCRadioButton")
             Click(form, "CheckBitbutton")
@@ -259,7 +263,7 @@ Public Class MainFormTests
             Click(form, "FinishButton")
 
             Assert.Null(Click(form, "resetButton1"))
-            Assert.Equal(atStart, form.Controls.Cast(Of Control)().Where(Function(c) c.Visible).Select(Function(c) c.Name).ToList())
+            Assert.Equal(atStart, VisibleNames(form))
             Assert.True(form.Controls.Cast(Of Control)().All(Function(c) c.Enabled))
             Assert.Equal(New String("0"c, 17), BitsOf(form))
             For Each box In {"HostTextBox", "SubnetTextBox", "cidrTextBox", "IntervalTextBox", "lastusable1TextBox", "lastusable2TextBox", "lastusable3TextBox", "lastusable4TextBox"}
