@@ -494,9 +494,10 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub HostTextBox_TextChanged(sender As Object, e As EventArgs) Handles HostTextBox.TextChanged 'Start of event handler when the input is change in the hosttextbox
 
-        ' TryParse leaves host at 0 when the text is empty, not a whole number, or too large for
-        ' an Integer. Any of these falls into the first range below and gives /30.
-        Integer.TryParse(HostTextBox.Text, host) 'This is where the first step begins
+        ' TryParse leaves host at 0 when the text is empty or not a whole number, which falls into
+        ' the first range below and gives /30. A count too large for an Integer is held as the
+        ' largest one, so both classes refuse it.
+        If Not Integer.TryParse(HostTextBox.Text, host) AndAlso IsNumeric(HostTextBox.Text) Then host = Integer.MaxValue 'This is where the first step begins
         'this block of code calculates what is the cidr based on the integer the value of host had been parsed into.
         If host >= 0 And host <= 2 Then
             cidr = 30

@@ -205,6 +205,7 @@ Public Class MainFormTests
     <InlineData("65534", "ClassBRadioButton", Nothing)>
     <InlineData("300", "ClassCRadioButton", "This number of host exceeds the maximum allowed by a class C")>
     <InlineData("70000", "ClassBRadioButton", "This number of host exceeds the maximum allowed by a class B")>
+    <InlineData("3000000000", "ClassCRadioButton", "This number of host exceeds the maximum allowed by a class C")>
     Public Sub ClassChoiceTakesCountsWithinItsLimitAndWarnsPastIt(hosts As String, choice As String, warning As String)
         Using form = Open()
             TypeHosts(form, hosts)
