@@ -25,7 +25,7 @@ Partial Public Class MainForm
         bit15.Text = "0" 'Initialize TextBox on the MainForm
         bit16.Text = "0" 'Initialize TextBox on the MainForm
         Bit17.Text = "0" 'Initialize TextBox on the MainForm
-        octetintervalTextBox.Text = "1" 'Initialize TextBox on the MainForm
+        octetintervalListBox.Text = "1" 'Initialize TextBox on the MainForm
         ' The answer labels stay hidden until a wrong answer at the matching step reveals them.
         subnetlabel1.Visible = False 'Initialize Labels on the MainForm to be hidden on runtime
         subnetlabel2.Visible = False 'Initialize Labels on the MainForm to be hidden on runtime
@@ -316,7 +316,7 @@ Partial Public Class MainForm
         octetLabel.Visible = False
         IntervalTextBox.Visible = False
         InterveralLabel.Visible = False
-        octetintervalTextBox.Visible = False
+        octetintervalListBox.Visible = False
         IntervalnextButton.Visible = False
         octetcheckButton.Visible = False
         octetnextButton.Visible = False
@@ -326,7 +326,7 @@ Partial Public Class MainForm
         IntervalTextBox.Text = ""
         ' "1" is never a correct octet for any prefix, since the answers are 2, 3 or 4. The octet
         ' check fails until the learner changes it.
-        octetintervalTextBox.Text = "1"
+        octetintervalListBox.Text = "1"
         SubnetTextBox.Text = ""
         cidrTextBox.Text = ""
         ' Emptying the box fires HostTextBox_TextChanged when it held text. That sets cidr from a
@@ -460,7 +460,7 @@ Partial Public Class MainForm
         ClassBRadioButton.Enabled = True
         ClassCRadioButton.Enabled = True
         IntervalTextBox.Enabled = True
-        octetintervalTextBox.Enabled = True
+        octetintervalListBox.Enabled = True
         lastusable1TextBox.Enabled = True
         lastusable2TextBox.Enabled = True
         lastusable3TextBox.Enabled = True
@@ -688,7 +688,7 @@ Partial Public Class MainForm
     Private Sub IntervalnextButton_Click(sender As Object, e As EventArgs) Handles IntervalnextButton.Click 'Start of event handler when the IntervalnextButton is clicked
         ' Shows the octet step. The box keeps the value set at load or reset until the learner
         ' changes it.
-        octetintervalTextBox.Visible = True 'Sets the TextBox to be displayed
+        octetintervalListBox.Visible = True 'Sets the ListBox to be displayed
         octetLabel.Visible = True 'Sets the Label to be displayed
         octetcheckButton.Visible = True 'Sets the CheckButton to be displayed
     End Sub 'End of event handler
@@ -700,50 +700,50 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub octetcheckButton_Click(sender As Object, e As EventArgs) Handles octetcheckButton.Click 'Start of event handler when the octetcheckButton is clicked
 
-        If cidr = 30 And octetintervalTextBox.Text = "4" Then 'This case is for where the cidr is 30
+        If cidr = 30 And octetintervalListBox.Text = "4" Then 'This case is for where the cidr is 30
             ' Revealing this button is the pass flag that the check below reads.
             octetnextButton.Visible = True
         End If
-        If cidr = 29 And octetintervalTextBox.Text = "4" Then 'This case is for where the cidr is 29
+        If cidr = 29 And octetintervalListBox.Text = "4" Then 'This case is for where the cidr is 29
             octetnextButton.Visible = True
         End If
-        If cidr = 28 And octetintervalTextBox.Text = "4" Then 'This case is for where the cidr is 28
+        If cidr = 28 And octetintervalListBox.Text = "4" Then 'This case is for where the cidr is 28
             octetnextButton.Visible = True
         End If
-        If cidr = 27 And octetintervalTextBox.Text = "4" Then 'This case is for where the cidr is 27
+        If cidr = 27 And octetintervalListBox.Text = "4" Then 'This case is for where the cidr is 27
             octetnextButton.Visible = True
         End If
-        If cidr = 26 And octetintervalTextBox.Text = "4" Then 'This case is for where the cidr is 26
+        If cidr = 26 And octetintervalListBox.Text = "4" Then 'This case is for where the cidr is 26
             octetnextButton.Visible = True
         End If
-        If cidr = 25 And octetintervalTextBox.Text = "4" Then 'This case is for where the cidr is 25
+        If cidr = 25 And octetintervalListBox.Text = "4" Then 'This case is for where the cidr is 25
             octetnextButton.Visible = True
         End If
-        If cidr = 24 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 24
+        If cidr = 24 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 24
             octetnextButton.Visible = True
         End If
-        If cidr = 23 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 23
+        If cidr = 23 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 23
             octetnextButton.Visible = True
         End If
-        If cidr = 22 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 22
+        If cidr = 22 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 22
             octetnextButton.Visible = True
         End If
-        If cidr = 21 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 21
+        If cidr = 21 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 21
             octetnextButton.Visible = True
         End If
-        If cidr = 20 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 20
+        If cidr = 20 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 20
             octetnextButton.Visible = True
         End If
-        If cidr = 19 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 19
+        If cidr = 19 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 19
             octetnextButton.Visible = True
         End If
-        If cidr = 18 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 18
+        If cidr = 18 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 18
             octetnextButton.Visible = True
         End If
-        If cidr = 17 And octetintervalTextBox.Text = "3" Then 'This case is for where the cidr is 17
+        If cidr = 17 And octetintervalListBox.Text = "3" Then 'This case is for where the cidr is 17
             octetnextButton.Visible = True
         End If
-        If cidr = 16 And octetintervalTextBox.Text = "2" Then 'This case is for where the cidr is 16
+        If cidr = 16 And octetintervalListBox.Text = "2" Then 'This case is for where the cidr is 16
             octetnextButton.Visible = True
         End If
 
@@ -752,8 +752,8 @@ Partial Public Class MainForm
             MessageBox.Show("The octet selected is incorrect.") 'warns the user
         Else
             ' Locks the checked octet once the last usable host step can be opened.
-            octetintervalTextBox.Enabled = False 'This is where the program clears the selection and disables the box
-            octetintervalTextBox.ClearSelected()
+            octetintervalListBox.Enabled = False 'This is where the program clears the selection and disables the box
+            octetintervalListBox.ClearSelected()
         End If
     End Sub 'End of event handler
 

@@ -100,7 +100,7 @@ Partial Class MainForm
         Me.octetLabel = New System.Windows.Forms.Label()
         Me.octetcheckButton = New System.Windows.Forms.Button()
         Me.octetnextButton = New System.Windows.Forms.Button()
-        Me.octetintervalTextBox = New System.Windows.Forms.ListBox()
+        Me.octetintervalListBox = New System.Windows.Forms.ListBox()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.intervallabel11 = New System.Windows.Forms.Label()
@@ -1005,15 +1005,15 @@ Partial Class MainForm
         Me.octetnextButton.UseVisualStyleBackColor = True
         Me.octetnextButton.Visible = False
         '
-        'octetintervalTextBox
+        'octetintervalListBox
         '
-        Me.octetintervalTextBox.FormattingEnabled = True
-        Me.octetintervalTextBox.Items.AddRange(New Object() {"1", "2", "3", "4"})
-        Me.octetintervalTextBox.Location = New System.Drawing.Point(422, 272)
-        Me.octetintervalTextBox.Name = "octetintervalTextBox"
-        Me.octetintervalTextBox.Size = New System.Drawing.Size(77, 17)
-        Me.octetintervalTextBox.TabIndex = 154
-        Me.octetintervalTextBox.Visible = False
+        Me.octetintervalListBox.FormattingEnabled = True
+        Me.octetintervalListBox.Items.AddRange(New Object() {"1", "2", "3", "4"})
+        Me.octetintervalListBox.Location = New System.Drawing.Point(422, 272)
+        Me.octetintervalListBox.Name = "octetintervalListBox"
+        Me.octetintervalListBox.Size = New System.Drawing.Size(77, 17)
+        Me.octetintervalListBox.TabIndex = 154
+        Me.octetintervalListBox.Visible = False
         '
         'Label25
         '
@@ -1435,7 +1435,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.intervallabel18)
         Me.Controls.Add(Me.Label26)
         Me.Controls.Add(Me.Label25)
-        Me.Controls.Add(Me.octetintervalTextBox)
+        Me.Controls.Add(Me.octetintervalListBox)
         Me.Controls.Add(Me.octetnextButton)
         Me.Controls.Add(Me.octetcheckButton)
         Me.Controls.Add(Me.octetLabel)

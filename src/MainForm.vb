@@ -20,11 +20,7 @@ Partial Public Class MainForm
     Friend WithEvents octetLabel As System.Windows.Forms.Label
     Friend WithEvents octetcheckButton As System.Windows.Forms.Button
     Friend WithEvents octetnextButton As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Despite its name this field is a ListBox, so code using it must use ListBox members such as
-    ''' Items and SelectedItem, not TextBox members such as Text editing.
-    ''' </summary>
-    Friend WithEvents octetintervalTextBox As System.Windows.Forms.ListBox
+    Friend WithEvents octetintervalListBox As System.Windows.Forms.ListBox
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents intervallabel11 As System.Windows.Forms.Label

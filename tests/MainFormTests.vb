@@ -116,7 +116,7 @@ Public Class MainFormTests
         Assert.Null(Answer(form, "SubnetTextBox", mask, "checksubnetbutton", "NextsubnetButton"))
         Assert.Null(Answer(form, "cidrTextBox", cidr, "cidrcheckbutton", "cidrnextbutton"))
         Assert.Null(Answer(form, "IntervalTextBox", interval, "IntervalCheckButton", "IntervalnextButton"))
-        Assert.Null(Answer(form, "octetintervalTextBox", octet, "octetcheckButton", "octetnextButton"))
+        Assert.Null(Answer(form, "octetintervalListBox", octet, "octetcheckButton", "octetnextButton"))
         Assert.Null(AnswerLastUsable(form, lastUsable))
     End Sub
 
@@ -140,7 +140,7 @@ Public Class MainFormTests
         ' The octet list opens at "1", which no prefix takes.
         Assert.Equal("The octet selected is incorrect.", Click(form, "octetcheckButton"))
         Assert.False(Find(form, "octetnextButton").Visible)
-        Assert.Null(Answer(form, "octetintervalTextBox", "4", "octetcheckButton", "octetnextButton"))
+        Assert.Null(Answer(form, "octetintervalListBox", "4", "octetcheckButton", "octetnextButton"))
 
         Assert.Equal("The IP address you have entered is incorrect", AnswerLastUsable(form, "192.168.1.30"))
         Assert.False(Find(form, "FinishButton").Visible)
