@@ -315,7 +315,7 @@ Partial Public Class MainForm
         IntervalCheckButton.Visible = False
         octetLabel.Visible = False
         IntervalTextBox.Visible = False
-        InterveralLabel.Visible = False
+        IntervalLabel.Visible = False
         octetintervalListBox.Visible = False
         IntervalnextButton.Visible = False
         octetcheckButton.Visible = False
@@ -603,7 +603,7 @@ Partial Public Class MainForm
         ' Shows the interval step, which is checked against the same cidr.
         IntervalCheckButton.Visible = True 'Sets the CheckButton to be displayed
         IntervalTextBox.Visible = True 'Sets the TextBox to be displayed
-        InterveralLabel.Visible = True 'Sets the Label to be displayed
+        IntervalLabel.Visible = True 'Sets the Label to be displayed
     End Sub 'End of event handler
 
     ''' <summary>

@@ -93,7 +93,7 @@ Partial Class MainForm
         Me.cidrcheckbutton = New System.Windows.Forms.Button()
         Me.cidrnextbutton = New System.Windows.Forms.Button()
         Me.resetButton1 = New System.Windows.Forms.Button()
-        Me.InterveralLabel = New System.Windows.Forms.Label()
+        Me.IntervalLabel = New System.Windows.Forms.Label()
         Me.IntervalTextBox = New System.Windows.Forms.TextBox()
         Me.IntervalCheckButton = New System.Windows.Forms.Button()
         Me.IntervalnextButton = New System.Windows.Forms.Button()
@@ -937,15 +937,15 @@ Partial Class MainForm
         Me.resetButton1.Text = "Reset"
         Me.resetButton1.UseVisualStyleBackColor = True
         '
-        'InterveralLabel
+        'IntervalLabel
         '
-        Me.InterveralLabel.AutoSize = True
-        Me.InterveralLabel.Location = New System.Drawing.Point(335, 231)
-        Me.InterveralLabel.Name = "InterveralLabel"
-        Me.InterveralLabel.Size = New System.Drawing.Size(81, 13)
-        Me.InterveralLabel.TabIndex = 146
-        Me.InterveralLabel.Text = "Interval Amount"
-        Me.InterveralLabel.Visible = False
+        Me.IntervalLabel.AutoSize = True
+        Me.IntervalLabel.Location = New System.Drawing.Point(335, 231)
+        Me.IntervalLabel.Name = "IntervalLabel"
+        Me.IntervalLabel.Size = New System.Drawing.Size(81, 13)
+        Me.IntervalLabel.TabIndex = 146
+        Me.IntervalLabel.Text = "Interval Amount"
+        Me.IntervalLabel.Visible = False
         '
         'IntervalTextBox
         '
@@ -1442,7 +1442,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.IntervalnextButton)
         Me.Controls.Add(Me.IntervalCheckButton)
         Me.Controls.Add(Me.IntervalTextBox)
-        Me.Controls.Add(Me.InterveralLabel)
+        Me.Controls.Add(Me.IntervalLabel)
         Me.Controls.Add(Me.resetButton1)
         Me.Controls.Add(Me.cidrnextbutton)
         Me.Controls.Add(Me.cidrcheckbutton)

@@ -13,7 +13,7 @@ Partial Public Class MainForm
     Friend WithEvents cidrcheckbutton As System.Windows.Forms.Button
     Friend WithEvents cidrnextbutton As System.Windows.Forms.Button
     Friend WithEvents resetButton1 As System.Windows.Forms.Button
-    Friend WithEvents InterveralLabel As System.Windows.Forms.Label
+    Friend WithEvents IntervalLabel As System.Windows.Forms.Label
     Friend WithEvents IntervalTextBox As System.Windows.Forms.TextBox
     Friend WithEvents IntervalCheckButton As System.Windows.Forms.Button
     Friend WithEvents IntervalnextButton As System.Windows.Forms.Button
