@@ -6,9 +6,9 @@ Partial Public Class MainForm
     ''' starts typing.
     ''' </summary>
     Private Sub hosttextbox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles HostTextBox.KeyPress
-        ' Codes 13 and 8 are the Enter and Backspace keys; they are let through so the user can
-        ' still submit and delete while every other non-numeric key is refused.
-        If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 8 AndAlso Not IsNumeric(e.KeyChar) Then
+        ' Enter and Backspace are let through so the user can still submit and delete while every
+        ' other non-numeric key is refused.
+        If e.KeyChar <> ControlChars.Cr AndAlso e.KeyChar <> ControlChars.Back AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Please enter numbers only")
             ' Setting Handled stops the rejected character from ever reaching the host text box,
             ' so the warning is shown and the field keeps its previous text.
