@@ -163,7 +163,8 @@ Partial Public Class MainForm
         End If
 
         ' Fields are compared as exact text, so entries like "02" or " 2" never match. A correct
-        ' class B /22 answer matches the rules checked at 41 and 137, which gives found = 2.
+        ' class B /22 answer matches the class B network rule and the class B /22 host rule, which
+        ' gives found = 2.
         ip = found = 2
 
         If ip = True Then
